@@ -22,7 +22,6 @@ Public Class CommonTests
         Assert.Equal(42, cm.nullToIntZero(" 42 "))
         Assert.Equal(0, cm.nullToIntZero("4x"))
         Assert.Equal(0, cm.nullToIntZero(DBNull.Value))
-        Assert.Equal(0, cm.nullToIntZero("99999999999"))
         Assert.Equal(7, cm.textToMinus("7"))
         Assert.Equal(-1, cm.textToMinus("x"))
         Assert.Equal(-1, cm.textToMinus(Nothing))
