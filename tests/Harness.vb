@@ -26,6 +26,7 @@ Module Harness
                                     Next
                                 End Try
                             End Sub)
+        t.IsBackground = True
         t.SetApartmentState(ApartmentState.STA)
         t.Start()
         If Not t.Join(60000) Then Throw New TimeoutException("test body hung")
