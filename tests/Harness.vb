@@ -13,7 +13,8 @@ Module Harness
     ''' <summary>Runs the test body on a new STA thread with no settings file, and rethrows its failure.</summary>
     Public Sub RunSta(ByVal body As Action)
         If Not SettingFile.StartsWith("/tmp/") Then Throw New InvalidOperationException("HOME is not the scratch folder: " & SettingFile)
-        If Directory.Exists(Path.GetDirectoryName(SettingFile)) Then Directory.Delete(Path.GetDirectoryName(SettingFile), True)
+        Dim folder = Path.GetDirectoryName(SettingFile)
+        If Directory.Exists(folder) Then Directory.Delete(folder, True)
         Dim failure As Exception = Nothing
         Dim t As New Thread(Sub()
                                 Try
