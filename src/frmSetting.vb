@@ -40,6 +40,8 @@ Public Class frmSetting
     '///////////////////////////////////////////////////////////////
     '///////////////////////////////////////////////////////////////
     Private Function readSettings() As Boolean
+        ' Declared outside Try so that the Catch can close it.
+        Dim obj_sr_Read As IO.StreamReader = Nothing
 
         ' Every exception in this block turns into a False result, and the caller shows one
         ' generic error.
@@ -48,7 +50,7 @@ Public Class frmSetting
             ' (18 SKU fields, 16 self-ship→FBA from/to lines, 16 FBA→self-ship lines, then the
             ' default tab). Adding, removing or reordering a field here needs the same change in
             ' saveSettings, or every later value loads into the wrong control.
-            Dim obj_sr_Read As IO.StreamReader = New IO.StreamReader(_sSettingFileFullPath, System.Text.Encoding.GetEncoding("shift-jis"))
+            obj_sr_Read = New IO.StreamReader(_sSettingFileFullPath, System.Text.Encoding.GetEncoding("shift-jis"))
             Dim sTmpSetting As String
 
             'SKU生成:先頭固定文字
@@ -185,7 +187,8 @@ Public Class frmSetting
             ' A missing line or a hyphen flag other than "True"/"False" makes Boolean.Parse throw
             ' and ends up here. Controls filled before the failing line keep the file's values,
             ' and later ones keep their designer defaults. A save after that writes this mix back
-            ' to the file.
+            ' to the file. The reader is closed, so that save can open the file.
+            If obj_sr_Read IsNot Nothing Then obj_sr_Read.Close()
             Return False
         End Try
 

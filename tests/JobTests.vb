@@ -132,6 +132,14 @@ Public Class JobTests
                    Assert.True(Ctl(Of RadioButton)(s, "optDateStyle12").Checked)
                    Assert.True(Ctl(Of RadioButton)(s, "optDesc").Checked)
                    Assert.Equal("FBA納品", Ctl(Of TextBox)(s, "txtTo1a").Text)
+
+                   ' A bad hyphen flag fails the read, yet the file is let go, so a save still writes it.
+                   s.Close()
+                   EditLines(1, "yes")
+                   Assert.Equal({"システム"}, CloseDialogs(Sub() Press(f, "btnSetting")))
+                   s = Application.OpenForms.OfType(Of frmSetting).Single
+                   CloseDialogs(Sub() Press(s, "btnSave"))
+                   Assert.Equal("True", ReadLines()(1))
                End Sub)
     End Sub
 
