@@ -49,9 +49,11 @@ Public Class frmMain
 
         Dim bRet As Boolean
 
-        Dim sr As StreamReader
+        Dim sr As StreamReader = Nothing
         Dim i As Integer
         Dim j As Integer
+        ' Kept so that a failed read leaves the settings in use as they were.
+        Dim oSettingsOld As mdlVariables.stSettings = _oSettings
 
         Try
 
@@ -115,6 +117,8 @@ Public Class frmMain
             bRet = True
 
         Catch ex As Exception
+            If sr IsNot Nothing Then Call sr.Close()
+            _oSettings = oSettingsOld
             bRet = False
         End Try
 
