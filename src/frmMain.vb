@@ -23,8 +23,8 @@ Public Class frmMain
 
             ' The settings file is setting.csv in a RenvirenSedoriTools folder under the user's
             ' Documents folder.
-            _sSettingFolderFullPath = System.Environment.GetFolderPath(Environment.SpecialFolder.Personal) + "\RenvirenSedoriTools"
-            _sSettingFileFullPath = _sSettingFolderFullPath + "\setting.csv"
+            _sSettingFolderFullPath = System.Environment.GetFolderPath(Environment.SpecialFolder.Personal) + "\" + cSettingFolderName
+            _sSettingFileFullPath = _sSettingFolderFullPath + "\" + cSettingFileName
 
             If Not Directory.Exists(_sSettingFolderFullPath) Then
                 Call Directory.CreateDirectory(_sSettingFolderFullPath)
