@@ -105,7 +105,7 @@ Public Class frmMain
 
             ' The last line picks the starting tab: exactly "SKU" opens the SKU tab, and any other
             ' value opens the description tab.
-            If sLast.Equals("SKU") Then
+            If sLast.Equals(cTabSku) Then
                 objTab.SelectedTab = objTbSKUGen
             Else
                 objTab.SelectedTab = objTbRepDesc
@@ -173,7 +173,7 @@ Public Class frmMain
                 sw.WriteLine(String.Empty)      'FBA→自己置換後
             Next
 
-            sw.WriteLine("SKU")
+            sw.WriteLine(cTabSku)
 
             Call sw.Close()
             Call sw.Dispose()

@@ -170,7 +170,7 @@ Public Class frmSetting
             sTmpSetting = clsCm.nullCheck(obj_sr_Read.ReadLine())
             ' Only the exact text "SKU" selects the SKU tab. "DESCRIPTION", a blank line or any
             ' other value selects the description tab.
-            If sTmpSetting.Equals("SKU") Then
+            If sTmpSetting.Equals(cTabSku) Then
                 Me.optSKU.Checked = True
             Else
                 Me.optDesc.Checked = True
@@ -322,11 +322,11 @@ Public Class frmSetting
             If Me.optSKU.Checked Then
                 ' readSettings tests only for "SKU". Any other text written here loads as the
                 ' description tab.
-                objSW.WriteLine("SKU")
+                objSW.WriteLine(cTabSku)
             Else
                 ' Any value other than "SKU" is read back as the description tab, so this exact
                 ' text is not checked on load.
-                objSW.WriteLine("DESCRIPTION")
+                objSW.WriteLine(cTabDesc)
             End If
             ' The file holds its full contents only after Close flushes the writer.
             objSW.Close()
