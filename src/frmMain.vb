@@ -62,10 +62,10 @@ Public Class frmMain
 
             ' Each pair array has 8 slots (indices 0 to 7) to match the loops below and in
             ' descExchange.
-            ReDim _oSettings.sJiToFbaFrom(7)
-            ReDim _oSettings.sJiToFbaTo(7)
-            ReDim _oSettings.sFbaToJiFrom(7)
-            ReDim _oSettings.sFbaToJiTo(7)
+            ReDim _oSettings.sJiToFbaFrom(cRepCount - 1)
+            ReDim _oSettings.sJiToFbaTo(cRepCount - 1)
+            ReDim _oSettings.sFbaToJiFrom(cRepCount - 1)
+            ReDim _oSettings.sFbaToJiTo(cRepCount - 1)
 
             ' The file is read by line position, not by key, so this order must match
             ' makeSettingFile exactly. A line that is missing or not True/False makes
@@ -91,12 +91,12 @@ Public Class frmMain
 
             ' Each pair is stored as two lines, from then to, so the order is from0, to0, from1,
             ' to1 and so on.
-            For i = 0 To 7
+            For i = 0 To cRepCount - 1
                 _oSettings.sJiToFbaFrom(i) = clsCm.nullCheck(sr.ReadLine) '自己→FBA置換前
                 _oSettings.sJiToFbaTo(i) = clsCm.nullCheck(sr.ReadLine) '自己→FBA置換後
             Next
 
-            For j = 0 To 7
+            For j = 0 To cRepCount - 1
                 _oSettings.sFbaToJiFrom(j) = clsCm.nullCheck(sr.ReadLine) 'FBA→自己置換前
                 _oSettings.sFbaToJiTo(j) = clsCm.nullCheck(sr.ReadLine) 'FBA→自己置換後
             Next
@@ -163,12 +163,12 @@ Public Class frmMain
             sw.WriteLine("False")           '仕入れ値後ハイフン有無
             sw.WriteLine(String.Empty)      '自由項目
 
-            For i = 0 To 7
+            For i = 0 To cRepCount - 1
                 sw.WriteLine(String.Empty)      '自己→FBA置換前
                 sw.WriteLine(String.Empty)      '自己→FBA置換後
             Next
 
-            For j = 0 To 7
+            For j = 0 To cRepCount - 1
                 sw.WriteLine(String.Empty)      'FBA→自己置換前
                 sw.WriteLine(String.Empty)      'FBA→自己置換後
             Next
@@ -354,7 +354,7 @@ Public Class frmMain
 
                 ' Pairs run in order, each on the output of the one before, so a later pair can
                 ' rewrite text an earlier one inserted.
-                For i = 0 To 7
+                For i = 0 To cRepCount - 1
 
                     ' An empty "from" is skipped because String.Replace throws on an empty search
                     ' string.
@@ -366,7 +366,7 @@ Public Class frmMain
 
             Else
 
-                For j = 0 To 7
+                For j = 0 To cRepCount - 1
 
                     If _oSettings.sFbaToJiFrom(j).Length > 0 Then
                         sDesc = sDesc.Replace(_oSettings.sFbaToJiFrom(j), _oSettings.sFbaToJiTo(j))
