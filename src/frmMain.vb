@@ -219,7 +219,6 @@ Public Class frmMain
             Dim drCb As DataRow
 
             dtCb = New DataTable
-            drCb = dtCb.NewRow
 
             cbxCondition.DataSource = Nothing
 
