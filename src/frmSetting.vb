@@ -10,7 +10,7 @@ Public Class frmSetting
 
     '///////////////////////////////////////////////////////////////
     '///////////////////////////////////////////////////////////////
-    '** Function name   : Init_Variables
+    '** Function name   : initVariables
     '** Description     : Initializing variables for form
     '** Arg.            : none
     '** Return          : none
